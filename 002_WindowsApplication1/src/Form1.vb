@@ -134,4 +134,78 @@ Partial Public Class Form1
     Friend WithEvents txtG As System.Windows.Forms.TextBox
 #End Region
 
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        cboFormat.Items.AddRange(New Object() {"BMP", "GIF", "PNG", "JPEG", "TIFF"})
+        cboFormat.SelectedIndex = 0
+    End Sub
+
+    ' True when field holds a number from min to max (a whole one if whole); else a MsgBox names the field.
+    Private Function CheckNumber(ByVal field As System.Windows.Forms.TextBox, ByVal name As String, ByVal min As Double, ByVal max As Double, Optional ByVal whole As Boolean = False) As Boolean
+        If IsNumeric(field.Text) AndAlso CDbl(field.Text) >= min AndAlso CDbl(field.Text) <= max AndAlso (Not whole OrElse CDbl(field.Text) = Int(CDbl(field.Text))) Then Return True
+        MsgBox(name & " must be " & If(whole, "a whole number", "a number") & " from " & min & " to " & max & ".", MsgBoxStyle.Exclamation)
+        Return False
+    End Function
+
+    Private Sub cmdBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBrowse.Click
+        OpenFileDialog1.Filter = "Image Files|*.bmp;*.gif;*.png;*.jpg;*.jpeg;*.tif;*.tiff|All Files|*.*"
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
+        If Not TiffViewer1.CheckValidFormat(OpenFileDialog1.FileName) Then
+            MsgBox("Not a valid image file: " & OpenFileDialog1.FileName, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End If
+        TiffViewer1.LoadImage(OpenFileDialog1.FileName)
+        Text1.Text = OpenFileDialog1.FileName
+        cboFormat_SelectedIndexChanged(sender, e)
+        txtWidth.Text = TiffViewer1.GetWidth()
+        txtHeight.Text = TiffViewer1.GetHeight()
+        txtHResolution.Text = TiffViewer1.GetHResolution()
+        txtVResolution.Text = TiffViewer1.GetVResolution()
+        cmdUndo.Enabled = False
+    End Sub
+
+    Private Sub cboFormat_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboFormat.SelectedIndexChanged
+        If Text1.Text = "" Then Exit Sub
+        Dim extensions() As String = {".bmp", ".gif", ".png", ".jpg", ".tif"}
+        Text2.Text = System.IO.Path.ChangeExtension(Text1.Text, extensions(cboFormat.SelectedIndex))
+    End Sub
+
+    Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSave.Click
+        If Text1.Text = "" Then
+            MsgBox("Please browse for an input image first.", MsgBoxStyle.Exclamation)
+            Exit Sub
+        End If
+        Dim saved As Boolean
+        Select Case cboFormat.SelectedIndex
+            Case 0
+                saved = TiffViewer1.SaveAsBmp(Text2.Text)
+            Case 1
+                saved = TiffViewer1.SaveAsGif(Text2.Text)
+            Case 2
+                saved = TiffViewer1.SaveAsPng(Text2.Text)
+            Case 3
+                If Not CheckNumber(txtJPGQuality, "JPG Quality", 0, 100) Then Exit Sub
+                TiffViewer1.JpegQuality = CShort(txtJPGQuality.Text)
+                saved = TiffViewer1.SaveAsJpeg(Text2.Text)
+            Case 4
+                If Option1.Checked Then
+                    TiffViewer1.TiffCompression = 5
+                ElseIf Option2.Checked Then
+                    TiffViewer1.TiffCompression = 3
+                ElseIf Option3.Checked Then
+                    TiffViewer1.TiffCompression = 4
+                ElseIf Option4.Checked Then
+                    TiffViewer1.TiffCompression = 2
+                Else
+                    TiffViewer1.TiffCompression = 1
+                End If
+                saved = TiffViewer1.SaveAsTiff(Text2.Text)
+        End Select
+        If Not saved Then MsgBox("Could not save " & Text2.Text, MsgBoxStyle.Exclamation)
+    End Sub
+
+    Private Sub cmdOriginal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOriginal.Click
+        TiffViewer1.LoadImage(Text1.Text)
+        cmdUndo.Enabled = False
+    End Sub
+
 End Class
