@@ -137,6 +137,10 @@ Partial Public Class Form1
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         cboFormat.Items.AddRange(New Object() {"BMP", "GIF", "PNG", "JPEG", "TIFF"})
         cboFormat.SelectedIndex = 0
+        cboAlign.Items.AddRange(New Object() {"Top Left", "Top Center", "Top Right", "Middle Left", "Middle Center", "Middle Right", "Bottom Left", "Bottom Center", "Bottom Right"})
+        cboAlign.SelectedIndex = TiffViewer1.Alignment
+        cboBackStyle.Items.AddRange(New Object() {"Transparent", "Opaque"})
+        cboBackStyle.SelectedIndex = TiffViewer1.BackStyle
     End Sub
 
     ' True when field holds a number from min to max (a whole one if whole); else a MsgBox names the field.
@@ -206,6 +210,65 @@ Partial Public Class Form1
     Private Sub cmdOriginal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOriginal.Click
         TiffViewer1.LoadImage(Text1.Text)
         cmdUndo.Enabled = False
+    End Sub
+
+    Private Sub cmdZoomIn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdZoomIn.Click
+        TiffViewer1.ZoomRatio = TiffViewer1.ZoomRatio * 2
+        TiffViewer1.Zoom()
+    End Sub
+
+    Private Sub cmdZoomOut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdZoomOut.Click
+        TiffViewer1.ZoomRatio = TiffViewer1.ZoomRatio / 2
+        TiffViewer1.Zoom()
+    End Sub
+
+    Private Sub cmdZoomToFit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdZoomToFit.Click
+        TiffViewer1.ZoomToFit()
+    End Sub
+
+    Private Sub cmdZoomByWidth_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdZoomByWidth.Click
+        TiffViewer1.ZoomToFitByWidth()
+    End Sub
+
+    Private Sub cmdZoomByHeight_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdZoomByHeight.Click
+        TiffViewer1.ZoomToFitByHeight()
+    End Sub
+
+    Private Sub cboAlign_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboAlign.SelectedIndexChanged
+        TiffViewer1.Alignment = cboAlign.SelectedIndex
+    End Sub
+
+    Private Sub chkShowBorder_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkShowBorder.CheckedChanged
+        TiffViewer1.ShowBorder = chkShowBorder.Checked
+    End Sub
+
+    Private Sub cmdBorderColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBorderColor.Click
+        If ColorDialog1.ShowDialog() = DialogResult.OK Then TiffViewer1.BorderColor = ColorDialog1.Color
+    End Sub
+
+    Private Sub txtBorderWidth_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtBorderWidth.TextChanged
+        If CheckNumber(txtBorderWidth, "Border Width", 1, 100, True) Then TiffViewer1.BorderWidth = CInt(txtBorderWidth.Text)
+    End Sub
+
+    Private Sub cmdForeColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdForeColor.Click
+        If ColorDialog1.ShowDialog() = DialogResult.OK Then TiffViewer1.ForeColor = ColorDialog1.Color
+    End Sub
+
+    Private Sub cmdBackColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBackColor.Click
+        If ColorDialog1.ShowDialog() = DialogResult.OK Then TiffViewer1.BackColor = ColorDialog1.Color
+    End Sub
+
+    Private Sub cboBackStyle_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboBackStyle.SelectedIndexChanged
+        TiffViewer1.BackStyle = cboBackStyle.SelectedIndex
+    End Sub
+
+    Private Sub TiffViewer1_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TiffViewer1.MouseMove
+        txtMousePosX.Text = TiffViewer1.GetMouseXpos()
+        txtMousePosY.Text = TiffViewer1.GetMouseYpos()
+    End Sub
+
+    Private Sub chkMovementMode_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkMovementMode.CheckedChanged
+        TiffViewer1.MovementMode = chkMovementMode.Checked
     End Sub
 
 End Class

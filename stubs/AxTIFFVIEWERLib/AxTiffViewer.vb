@@ -21,6 +21,80 @@ Public Class AxTiffViewer
     ' Compression of SaveAsTiff, as the TIFF tag value: 1 none, 2 CCITT RLE, 3 CCITT3, 4 CCITT4, 5 LZW.
     Public Property TiffCompression As Short = 5
 
+    ' 1 shows the image at 100 %.
+    Public Property ZoomRatio As Double = 1
+
+    ' Dragging moves the image when scroll bars show.
+    Public Property MovementMode As Boolean
+
+    ' Where an image smaller than the control sits: left/center/right by Alignment Mod 3,
+    ' top/middle/bottom by Alignment \ 3.
+    Public Property Alignment As Short
+        Get
+            Return alignmentValue
+        End Get
+        Set(ByVal value As Short)
+            alignmentValue = value
+            Invalidate()
+        End Set
+    End Property
+    Private alignmentValue As Short
+
+    ' Around the image: 0 transparent (the parent's background colour), 1 opaque (BackColor).
+    Public Property BackStyle As Short
+        Get
+            Return backStyleValue
+        End Get
+        Set(ByVal value As Short)
+            backStyleValue = value
+            Invalidate()
+        End Set
+    End Property
+    Private backStyleValue As Short = 1
+
+    ' A frame of BorderWidth pixels in BorderColor inside the control's edge.
+    Public Property ShowBorder As Boolean
+        Get
+            Return showBorderValue
+        End Get
+        Set(ByVal value As Boolean)
+            showBorderValue = value
+            Invalidate()
+        End Set
+    End Property
+    Private showBorderValue As Boolean
+
+    Public Property BorderColor As Color
+        Get
+            Return borderColorValue
+        End Get
+        Set(ByVal value As Color)
+            borderColorValue = value
+            Invalidate()
+        End Set
+    End Property
+    Private borderColorValue As Color = Color.Black
+
+    Public Property BorderWidth As Integer
+        Get
+            Return borderWidthValue
+        End Get
+        Set(ByVal value As Integer)
+            borderWidthValue = value
+            Invalidate()
+        End Set
+    End Property
+    Private borderWidthValue As Integer = 1
+
+    ' The last mouse position, and the mouse and scroll positions where the button went down.
+    Private mouse, dragFrom, scrollFrom As Point
+
+    Public Sub New()
+        DoubleBuffered = True
+        ResizeRedraw = True
+        AutoScroll = True
+    End Sub
+
     Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
     End Sub
 
@@ -68,9 +142,84 @@ Public Class AxTiffViewer
         Return CInt(picture.VerticalResolution)
     End Function
 
+    ' Shows the image at ZoomRatio, with scroll bars when it is larger than the control.
     Public Sub Zoom()
+        AutoScrollMinSize = If(picture Is Nothing, Size.Empty, ImageBounds().Size)
         Invalidate()
     End Sub
+
+    Public Sub ZoomToFit()
+        If picture Is Nothing Then Return
+        ZoomRatio = Math.Min(Width / picture.Width, Height / picture.Height)
+        Zoom()
+    End Sub
+
+    ' Fits the width; when the height then overflows, the vertical scroll bar takes its room.
+    Public Sub ZoomToFitByWidth()
+        If picture Is Nothing Then Return
+        ZoomRatio = Width / picture.Width
+        If picture.Height * ZoomRatio > Height Then ZoomRatio = (Width - SystemInformation.VerticalScrollBarWidth) / picture.Width
+        Zoom()
+    End Sub
+
+    Public Sub ZoomToFitByHeight()
+        If picture Is Nothing Then Return
+        ZoomRatio = Height / picture.Height
+        If picture.Width * ZoomRatio > Width Then ZoomRatio = (Height - SystemInformation.HorizontalScrollBarHeight) / picture.Height
+        Zoom()
+    End Sub
+
+    ' Where the zoomed image stands in the control: aligned when smaller, else scrolled.
+    Private Function ImageBounds() As Rectangle
+        Dim size As New Size(CInt(picture.Width * ZoomRatio), CInt(picture.Height * ZoomRatio))
+        Dim x As Integer = If(size.Width < ClientSize.Width, (ClientSize.Width - size.Width) * (Alignment Mod 3) \ 2, AutoScrollPosition.X)
+        Dim y As Integer = If(size.Height < ClientSize.Height, (ClientSize.Height - size.Height) * (Alignment \ 3) \ 2, AutoScrollPosition.Y)
+        Return New Rectangle(New Point(x, y), size)
+    End Function
+
+    Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
+        e.Graphics.Clear(If(BackStyle = 0 AndAlso Parent IsNot Nothing, Parent.BackColor, BackColor))
+        If picture IsNot Nothing Then
+            e.Graphics.InterpolationMode = Drawing2D.InterpolationMode.NearestNeighbor
+            e.Graphics.PixelOffsetMode = Drawing2D.PixelOffsetMode.Half
+            e.Graphics.DrawImage(picture, ImageBounds())
+        End If
+        If ShowBorder Then
+            Using pen As New Pen(BorderColor)
+                For i As Integer = 0 To BorderWidth - 1
+                    e.Graphics.DrawRectangle(pen, i, i, ClientSize.Width - 1 - 2 * i, ClientSize.Height - 1 - 2 * i)
+                Next
+            End Using
+        End If
+        MyBase.OnPaint(e)
+    End Sub
+
+    Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
+        mouse = e.Location
+        dragFrom = e.Location
+        scrollFrom = New Point(-AutoScrollPosition.X, -AutoScrollPosition.Y)
+        MyBase.OnMouseDown(e)
+    End Sub
+
+    Protected Overrides Sub OnMouseMove(ByVal e As MouseEventArgs)
+        mouse = e.Location
+        If e.Button = MouseButtons.Left AndAlso MovementMode Then
+            AutoScrollPosition = New Point(scrollFrom.X - (e.X - dragFrom.X), scrollFrom.Y - (e.Y - dragFrom.Y))
+            Invalidate()
+        End If
+        MyBase.OnMouseMove(e)
+    End Sub
+
+    ' The image pixel under the mouse; -1 with no image.
+    Public Function GetMouseXpos() As Double
+        If picture Is Nothing Then Return -1
+        Return Math.Floor((mouse.X - ImageBounds().X) / ZoomRatio)
+    End Function
+
+    Public Function GetMouseYpos() As Double
+        If picture Is Nothing Then Return -1
+        Return Math.Floor((mouse.Y - ImageBounds().Y) / ZoomRatio)
+    End Function
 
     Public Function SaveAsBmp(ByVal FilePath As String) As Boolean
         Return Save(FilePath, ImageFormat.Bmp, Nothing)

@@ -27,13 +27,18 @@ Public Module FormDriver
         Return timer
     End Function
 
-    ' Clicks the dialog's accept button; returns its message (Mono's MessageBoxForm keeps it in
+    ' Clicks the dialog's accept button (else its OK button); returns its message (Mono's MessageBoxForm keeps it in
     ' msgbox_text), or its title for other dialogs.
     Public Function Accept(ByVal dialog As Form) As String
         Dim field As System.Reflection.FieldInfo = dialog.GetType().GetField("msgbox_text", System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance)
         Dim text As String = If(field Is Nothing, dialog.Text, CStr(field.GetValue(dialog)))
-        CType(dialog.AcceptButton, Button).PerformClick()
+        Dim ok As Button = If(CType(dialog.AcceptButton, Button), Descendants(dialog).OfType(Of Button)().First(Function(b) b.Text = "OK"))
+        ok.PerformClick()
         Return text
+    End Function
+
+    Private Function Descendants(ByVal parent As Control) As IEnumerable(Of Control)
+        Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(Descendants(c)))
     End Function
 
     ' Clicks button, answering the first dialog it opens with answerFirst if given; returns the
@@ -64,6 +69,24 @@ Public Module FormDriver
                                                    Accept(dialog)
                                                End Sub)
     End Function
+
+    ' Sends a mouse event ("Down", "Move" or "Up") at (x, y) of control, as the window system does.
+    Public Sub MouseAt(ByVal control As Control, ByVal kind As String, ByVal x As Integer, ByVal y As Integer, Optional ByVal button As MouseButtons = MouseButtons.Left)
+        GetType(Control).GetMethod("OnMouse" & kind, System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance).Invoke(control, {New MouseEventArgs(button, 1, x, y, 0)})
+    End Sub
+
+    ' What control shows now.
+    Public Function Painted(ByVal control As Control) As Bitmap
+        Dim bmp As New Bitmap(control.Width, control.Height)
+        control.DrawToBitmap(bmp, New Rectangle(Point.Empty, control.Size))
+        Return bmp
+    End Function
+
+    ' Clicks a button that asks for a colour, picking color in the dialog.
+    Public Sub PickColor(ByVal form As Form1, ByVal button As Button, ByVal color As Color)
+        form.ColorDialog1.Color = color
+        ClickForMessage(button, Sub(dialog) Accept(dialog))
+    End Sub
 
     ' A bitmap of width x height filled with fill, then drawn on by draw, saved as PNG in a new temp folder.
     Public Function MakeImage(ByVal width As Integer, ByVal height As Integer, ByVal fill As Color, Optional ByVal draw As Action(Of Bitmap) = Nothing) As String
