@@ -271,4 +271,90 @@ Partial Public Class Form1
         TiffViewer1.MovementMode = chkMovementMode.Checked
     End Sub
 
+    Private Sub ShowUndo()
+        cmdUndo.Enabled = TiffViewer1.GetUndo() > 0
+    End Sub
+
+    Private Sub cmdRotate90_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRotate90.Click
+        TiffViewer1.Rotate90()
+        ShowUndo()
+    End Sub
+
+    Private Sub cmdRotate180_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRotate180.Click
+        TiffViewer1.Rotate180()
+        ShowUndo()
+    End Sub
+
+    Private Sub cmdRotate270_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRotate270.Click
+        TiffViewer1.Rotate270()
+        ShowUndo()
+    End Sub
+
+    Private Sub cmdRotateByAngle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRotateByAngle.Click
+        If Not CheckNumber(txtAngle, "Angle", -360, 360, True) Then Exit Sub
+        TiffViewer1.RotateByAngle(CInt(txtAngle.Text))
+        ShowUndo()
+    End Sub
+
+    Private Sub cmdHFlip_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdHFlip.Click
+        TiffViewer1.Flip(False)
+        ShowUndo()
+    End Sub
+
+    Private Sub cmdVFlip_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdVFlip.Click
+        TiffViewer1.Flip(True)
+        ShowUndo()
+    End Sub
+
+    Private Sub cmdGrayScale_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdGrayScale.Click
+        TiffViewer1.ConvertImageToGrayScaled()
+        ShowUndo()
+    End Sub
+
+    Private Sub cmdBlackWhite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBlackWhite.Click
+        TiffViewer1.ConvertImageToBlackWhite()
+        ShowUndo()
+    End Sub
+
+    Private Sub cmdResize_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdResize.Click
+        If Not (CheckNumber(txtWidth, "Width", 1, 10000, True) AndAlso CheckNumber(txtHeight, "Height", 1, 10000, True)) Then Exit Sub
+        TiffViewer1.Resize(CInt(txtWidth.Text), CInt(txtHeight.Text))
+        ShowUndo()
+    End Sub
+
+    Private Sub cmdTextColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdTextColor.Click
+        If ColorDialog1.ShowDialog() = DialogResult.OK Then TiffViewer1.TextColor = ColorDialog1.Color
+    End Sub
+
+    ' Sets the viewer's font from the Draw Text fields; False after a MsgBox when a field is bad.
+    Private Function SetTextFont() As Boolean
+        If Not (CheckNumber(txtFontSize, "Font Size", 1, 1000) AndAlso CheckNumber(txtDrawPosX, "Position X", -32768, 32767, True) AndAlso CheckNumber(txtDrawPosY, "Position Y", -32768, 32767, True)) Then Return False
+        Dim style As FontStyle = FontStyle.Regular
+        If chkBold.Checked Then style = style Or FontStyle.Bold
+        If chkItalic.Checked Then style = style Or FontStyle.Italic
+        TiffViewer1.Font = New Font(TiffViewer1.Font.FontFamily, CSng(txtFontSize.Text), style)
+        Return True
+    End Function
+
+    Private Sub cmdDrawText_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDrawText.Click
+        If Not SetTextFont() Then Exit Sub
+        Dim drawn As String = InputBox("Text to draw:", "Draw Text")
+        If drawn = "" Then Exit Sub
+        TiffViewer1.DrawText(CShort(txtDrawPosX.Text), CShort(txtDrawPosY.Text), drawn)
+        ShowUndo()
+    End Sub
+
+    Private Sub cmdDrawRotateText_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDrawRotateText.Click
+        If Not (SetTextFont() AndAlso CheckNumber(txtTextAngle, "Angle", -360, 360, True)) Then Exit Sub
+        Dim drawn As String = InputBox("Text to draw:", "Draw Rotate Text")
+        If drawn = "" Then Exit Sub
+        TiffViewer1.DrawRotateText(CShort(txtDrawPosX.Text), CShort(txtDrawPosY.Text), drawn, CShort(txtTextAngle.Text), True)
+        ShowUndo()
+    End Sub
+
+    Private Sub cmdUndo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdUndo.Click
+        TiffViewer1.Undo()
+        ShowUndo()
+    End Sub
+
 End Class

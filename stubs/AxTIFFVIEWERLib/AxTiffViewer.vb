@@ -12,6 +12,9 @@ Public Class AxTiffViewer
 
     Private picture As Bitmap
 
+    ' The images before each edit, the last one last.
+    Private ReadOnly undoImages As New List(Of Bitmap)
+
     ' The saved state of the native control; kept, not used.
     Public Property OcxState As System.Windows.Forms.AxHost.State
 
@@ -20,6 +23,9 @@ Public Class AxTiffViewer
 
     ' Compression of SaveAsTiff, as the TIFF tag value: 1 none, 2 CCITT RLE, 3 CCITT3, 4 CCITT4, 5 LZW.
     Public Property TiffCompression As Short = 5
+
+    ' The colour of DrawText and DrawRotateText, which draw in the control's Font.
+    Public Property TextColor As Color = Color.Black
 
     ' 1 shows the image at 100 %.
     Public Property ZoomRatio As Double = 1
@@ -119,6 +125,7 @@ Public Class AxTiffViewer
             picture = New Bitmap(source)
             picture.SetResolution(source.HorizontalResolution, source.VerticalResolution)
         End Using
+        undoImages.Clear()
         Zoom()
     End Sub
 
@@ -294,6 +301,17 @@ Public Class AxTiffViewer
         Return CInt(0.299 * c.R + 0.587 * c.G + 0.114 * c.B)
     End Function
 
+    ' A bitmap of width x height with the ARGB values of pixels, row after row.
+    Private Shared Function FromPixels(ByVal pixels() As Integer, ByVal width As Integer, ByVal height As Integer) As Bitmap
+        Dim bmp As New Bitmap(width, height, PixelFormat.Format32bppArgb)
+        Dim data As BitmapData = bmp.LockBits(New Rectangle(0, 0, width, height), ImageLockMode.WriteOnly, PixelFormat.Format32bppArgb)
+        For y As Integer = 0 To height - 1
+            System.Runtime.InteropServices.Marshal.Copy(pixels, y * width, data.Scan0 + y * data.Stride, width)
+        Next
+        bmp.UnlockBits(data)
+        Return bmp
+    End Function
+
     ' The ARGB values of all pixels of bmp, row after row.
     Private Shared Function ReadPixels(ByVal bmp As Bitmap) As Integer()
         Dim pixels(bmp.Width * bmp.Height - 1) As Integer
@@ -304,5 +322,120 @@ Public Class AxTiffViewer
         bmp.UnlockBits(data)
         Return pixels
     End Function
+
+    ' Makes edited the image, keeping the one before for Undo, and its resolution.
+    Private Sub Replace(ByVal edited As Bitmap)
+        If picture IsNot Nothing Then edited.SetResolution(picture.HorizontalResolution, picture.VerticalResolution)
+        undoImages.Add(picture)
+        picture = edited
+        Zoom()
+    End Sub
+
+    Public Sub Undo()
+        If undoImages.Count = 0 Then Return
+        picture = undoImages(undoImages.Count - 1)
+        undoImages.RemoveAt(undoImages.Count - 1)
+        Zoom()
+    End Sub
+
+    ' How many edits Undo can take back.
+    Public Function GetUndo() As Integer
+        Return undoImages.Count
+    End Function
+
+    Private Sub Turn(ByVal how As RotateFlipType)
+        If picture Is Nothing Then Return
+        Dim edited As New Bitmap(picture)
+        edited.RotateFlip(how)
+        Replace(edited)
+    End Sub
+
+    ' Rotate90, Rotate180 and Rotate270 turn clockwise.
+    Public Sub Rotate90()
+        Turn(RotateFlipType.Rotate90FlipNone)
+    End Sub
+
+    Public Sub Rotate180()
+        Turn(RotateFlipType.Rotate180FlipNone)
+    End Sub
+
+    Public Sub Rotate270()
+        Turn(RotateFlipType.Rotate270FlipNone)
+    End Sub
+
+    ' Mirrors top to bottom when Vertically, else left to right (pixel by pixel: libgdiplus's
+    ' RotateFlip does not flip).
+    Public Sub Flip(ByVal Vertically As Boolean)
+        If picture Is Nothing Then Return
+        Dim width As Integer = picture.Width, height As Integer = picture.Height
+        Dim pixels() As Integer = ReadPixels(picture)
+        Dim flipped(pixels.Length - 1) As Integer
+        For y As Integer = 0 To height - 1
+            For x As Integer = 0 To width - 1
+                flipped(y * width + x) = If(Vertically, pixels((height - 1 - y) * width + x), pixels(y * width + width - 1 - x))
+            Next
+        Next
+        Replace(FromPixels(flipped, width, height))
+    End Sub
+
+    ' Turns clockwise by Angle degrees on a canvas grown to hold the turned image, new corners white.
+    Public Sub RotateByAngle(ByVal Angle As Integer)
+        If picture Is Nothing Then Return
+        Dim cos As Double = Math.Abs(Math.Cos(Angle * Math.PI / 180)), sin As Double = Math.Abs(Math.Sin(Angle * Math.PI / 180))
+        Dim edited As New Bitmap(CInt(picture.Width * cos + picture.Height * sin), CInt(picture.Width * sin + picture.Height * cos))
+        Using g As Graphics = Graphics.FromImage(edited)
+            g.Clear(Color.White)
+            g.TranslateTransform(edited.Width / 2.0F, edited.Height / 2.0F)
+            g.RotateTransform(Angle)
+            g.DrawImage(picture, -picture.Width / 2.0F, -picture.Height / 2.0F, picture.Width, picture.Height)
+        End Using
+        Replace(edited)
+    End Sub
+
+    Public Sub ConvertImageToGrayScaled()
+        MapColors(Function(c) Color.FromArgb(c.A, Luminance(c), Luminance(c), Luminance(c)))
+    End Sub
+
+    Public Sub ConvertImageToBlackWhite()
+        MapColors(Function(c) If(Luminance(c) >= 128, Color.White, Color.Black))
+    End Sub
+
+    Private Sub MapColors(ByVal map As Func(Of Color, Color))
+        If picture Is Nothing Then Return
+        Dim pixels() As Integer = ReadPixels(picture)
+        For i As Integer = 0 To pixels.Length - 1
+            pixels(i) = map(Color.FromArgb(pixels(i))).ToArgb()
+        Next
+        Replace(FromPixels(pixels, picture.Width, picture.Height))
+    End Sub
+
+    ' Resamples the image to NewWidth x NewHeight.
+    Public Shadows Sub Resize(ByVal NewWidth As Integer, ByVal NewHeight As Integer)
+        If picture Is Nothing Then Return
+        Dim edited As New Bitmap(NewWidth, NewHeight)
+        Using g As Graphics = Graphics.FromImage(edited)
+            g.InterpolationMode = Drawing2D.InterpolationMode.HighQualityBicubic
+            g.PixelOffsetMode = Drawing2D.PixelOffsetMode.Half
+            g.DrawImage(picture, 0, 0, NewWidth, NewHeight)
+        End Using
+        Replace(edited)
+    End Sub
+
+    ' Draws Text into the image with its top left at image pixel (X, Y).
+    Public Sub DrawText(ByVal X As Short, ByVal Y As Short, ByVal Text As String)
+        DrawRotateText(X, Y, Text, 0, True)
+    End Sub
+
+    ' Draws Text turned by Degree about image pixel (X, Y), its top left.
+    Public Sub DrawRotateText(ByVal X As Short, ByVal Y As Short, ByVal Text As String, ByVal Degree As Short, ByVal IsClockwise As Boolean)
+        If picture Is Nothing Then Return
+        Dim edited As New Bitmap(picture)
+        Using g As Graphics = Graphics.FromImage(edited), brush As New SolidBrush(TextColor)
+            g.TranslateTransform(X, Y)
+            g.RotateTransform(If(IsClockwise, Degree, -Degree))
+            g.DrawString(Text, Font, brush, 0, 0)
+        End Using
+        Replace(edited)
+    End Sub
 
 End Class

@@ -61,6 +61,23 @@ Public Module FormDriver
         Return message
     End Function
 
+    ' An answer for a dialog asking for text (InputBox): types text and accepts.
+    Public Function Typing(ByVal text As String) As Action(Of Form)
+        Return Sub(dialog)
+                   Descendants(dialog).OfType(Of TextBox)().First().Text = text
+                   Accept(dialog)
+               End Sub
+    End Function
+
+    ' The viewer's image as SAVE writes it in BMP.
+    Public Function Saved(ByVal form As Form1) As Bitmap
+        form.cboFormat.SelectedIndex = 0
+        Assert.Null(ClickForMessage(form.cmdSave))
+        Using file As New Bitmap(form.Text2.Text)
+            Return New Bitmap(file)
+        End Using
+    End Function
+
     ' Picks path in the file dialog that Browse... opens; returns the message shown after, if any.
     Public Function Browse(ByVal form As Form1, ByVal path As String) As String
         Return ClickForMessage(form.cmdBrowse, Sub(dialog)
