@@ -267,6 +267,19 @@ Partial Public Class Form1
         txtMousePosY.Text = TiffViewer1.GetMouseYpos()
     End Sub
 
+    Private Sub TiffViewer1_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TiffViewer1.MouseDown
+        Dim x As Integer = TiffViewer1.GetMouseXpos()
+        Dim y As Integer = TiffViewer1.GetMouseYpos()
+        txtPixelColor.Text = TiffViewer1.GetPixelColor(x, y)
+        txtR.Text = TiffViewer1.GetPixelRed(x, y)
+        txtG.Text = TiffViewer1.GetPixelGreen(x, y)
+        txtB.Text = TiffViewer1.GetPixelBlue(x, y)
+    End Sub
+
+    Private Sub chkSelectionMode_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkSelectionMode.CheckedChanged
+        TiffViewer1.SelectionMode = chkSelectionMode.Checked
+    End Sub
+
     Private Sub chkMovementMode_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkMovementMode.CheckedChanged
         TiffViewer1.MovementMode = chkMovementMode.Checked
     End Sub
@@ -354,6 +367,19 @@ Partial Public Class Form1
 
     Private Sub cmdUndo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdUndo.Click
         TiffViewer1.Undo()
+        ShowUndo()
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        TiffViewer1.CopyToClipboard()
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        TiffViewer1.CopySelectionToClipboard()
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        TiffViewer1.PasteFromClipboard()
         ShowUndo()
     End Sub
 

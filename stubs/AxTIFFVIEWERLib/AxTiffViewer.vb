@@ -12,6 +12,9 @@ Public Class AxTiffViewer
 
     Private picture As Bitmap
 
+    ' The selected rectangle, in image pixels; empty when there is none.
+    Private selection As Rectangle
+
     ' The images before each edit, the last one last.
     Private ReadOnly undoImages As New List(Of Bitmap)
 
@@ -32,6 +35,9 @@ Public Class AxTiffViewer
 
     ' Dragging moves the image when scroll bars show.
     Public Property MovementMode As Boolean
+
+    ' Dragging marks the selection, drawn in ForeColor (before MovementMode when both are on).
+    Public Property SelectionMode As Boolean
 
     ' Where an image smaller than the control sits: left/center/right by Alignment Mod 3,
     ' top/middle/bottom by Alignment \ 3.
@@ -126,6 +132,7 @@ Public Class AxTiffViewer
             picture.SetResolution(source.HorizontalResolution, source.VerticalResolution)
         End Using
         undoImages.Clear()
+        selection = Rectangle.Empty
         Zoom()
     End Sub
 
@@ -190,6 +197,12 @@ Public Class AxTiffViewer
             e.Graphics.InterpolationMode = Drawing2D.InterpolationMode.NearestNeighbor
             e.Graphics.PixelOffsetMode = Drawing2D.PixelOffsetMode.Half
             e.Graphics.DrawImage(picture, ImageBounds())
+            If Not selection.IsEmpty Then
+                Using pen As New Pen(ForeColor)
+                    Dim bounds As Rectangle = ImageBounds()
+                    e.Graphics.DrawRectangle(pen, CSng(bounds.X + selection.X * ZoomRatio), CSng(bounds.Y + selection.Y * ZoomRatio), CSng(selection.Width * ZoomRatio), CSng(selection.Height * ZoomRatio))
+                End Using
+            End If
         End If
         If ShowBorder Then
             Using pen As New Pen(BorderColor)
@@ -205,28 +218,86 @@ Public Class AxTiffViewer
         mouse = e.Location
         dragFrom = e.Location
         scrollFrom = New Point(-AutoScrollPosition.X, -AutoScrollPosition.Y)
+        If e.Button = MouseButtons.Left AndAlso SelectionMode Then
+            selection = Rectangle.Empty
+            Invalidate()
+        End If
         MyBase.OnMouseDown(e)
     End Sub
 
     Protected Overrides Sub OnMouseMove(ByVal e As MouseEventArgs)
         mouse = e.Location
-        If e.Button = MouseButtons.Left AndAlso MovementMode Then
+        If e.Button = MouseButtons.Left AndAlso SelectionMode AndAlso picture IsNot Nothing Then
+            Dim a As Point = ImagePoint(dragFrom), b As Point = ImagePoint(e.Location)
+            selection = Rectangle.Intersect(Rectangle.FromLTRB(Math.Min(a.X, b.X), Math.Min(a.Y, b.Y), Math.Max(a.X, b.X), Math.Max(a.Y, b.Y)), New Rectangle(Point.Empty, picture.Size))
+            Invalidate()
+        ElseIf e.Button = MouseButtons.Left AndAlso MovementMode Then
             AutoScrollPosition = New Point(scrollFrom.X - (e.X - dragFrom.X), scrollFrom.Y - (e.Y - dragFrom.Y))
             Invalidate()
         End If
         MyBase.OnMouseMove(e)
     End Sub
 
+    ' The image pixel at point p of the control.
+    Private Function ImagePoint(ByVal p As Point) As Point
+        Dim bounds As Rectangle = ImageBounds()
+        Return New Point(CInt(Math.Floor((p.X - bounds.X) / ZoomRatio)), CInt(Math.Floor((p.Y - bounds.Y) / ZoomRatio)))
+    End Function
+
     ' The image pixel under the mouse; -1 with no image.
     Public Function GetMouseXpos() As Double
         If picture Is Nothing Then Return -1
-        Return Math.Floor((mouse.X - ImageBounds().X) / ZoomRatio)
+        Return ImagePoint(mouse).X
     End Function
 
     Public Function GetMouseYpos() As Double
         If picture Is Nothing Then Return -1
-        Return Math.Floor((mouse.Y - ImageBounds().Y) / ZoomRatio)
+        Return ImagePoint(mouse).Y
     End Function
+
+    ' The pixel's colour as R + 256 G + 65536 B; -1 outside the image.
+    Public Function GetPixelColor(ByVal X As Integer, ByVal Y As Integer) As Integer
+        If picture Is Nothing OrElse X < 0 OrElse Y < 0 OrElse X >= picture.Width OrElse Y >= picture.Height Then Return -1
+        Dim c As Color = picture.GetPixel(X, Y)
+        Return c.R + 256 * c.G + 65536 * c.B
+    End Function
+
+    Public Function GetPixelRed(ByVal X As Integer, ByVal Y As Integer) As Integer
+        Return ColorPart(GetPixelColor(X, Y), 0)
+    End Function
+
+    Public Function GetPixelGreen(ByVal X As Integer, ByVal Y As Integer) As Integer
+        Return ColorPart(GetPixelColor(X, Y), 8)
+    End Function
+
+    Public Function GetPixelBlue(ByVal X As Integer, ByVal Y As Integer) As Integer
+        Return ColorPart(GetPixelColor(X, Y), 16)
+    End Function
+
+    Private Shared Function ColorPart(ByVal rgb As Integer, ByVal shift As Integer) As Integer
+        If rgb < 0 Then Return -1
+        Return (rgb >> shift) And &HFF
+    End Function
+
+    ' Images travel on the clipboard under this format name (the one Mono carries within a program).
+    Private Const ClipboardFormat As String = "System.Drawing.Bitmap"
+
+    Public Sub CopyToClipboard()
+        If picture Is Nothing Then Return
+        Clipboard.SetData(ClipboardFormat, New Bitmap(picture))
+    End Sub
+
+    Public Sub CopySelectionToClipboard()
+        If picture Is Nothing OrElse selection.IsEmpty Then Return
+        Clipboard.SetData(ClipboardFormat, picture.Clone(selection, PixelFormat.Format32bppArgb))
+    End Sub
+
+    ' The clipboard's image becomes the image, as an edit; nothing when it holds none.
+    Public Sub PasteFromClipboard()
+        Dim pasted As Image = TryCast(Clipboard.GetData(ClipboardFormat), Image)
+        If pasted Is Nothing Then Return
+        Replace(New Bitmap(pasted))
+    End Sub
 
     Public Function SaveAsBmp(ByVal FilePath As String) As Boolean
         Return Save(FilePath, ImageFormat.Bmp, Nothing)
@@ -328,6 +399,7 @@ Public Class AxTiffViewer
         If picture IsNot Nothing Then edited.SetResolution(picture.HorizontalResolution, picture.VerticalResolution)
         undoImages.Add(picture)
         picture = edited
+        selection = Rectangle.Empty
         Zoom()
     End Sub
 
@@ -335,6 +407,7 @@ Public Class AxTiffViewer
         If undoImages.Count = 0 Then Return
         picture = undoImages(undoImages.Count - 1)
         undoImages.RemoveAt(undoImages.Count - 1)
+        selection = Rectangle.Empty
         Zoom()
     End Sub
 
