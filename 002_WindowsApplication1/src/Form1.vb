@@ -329,8 +329,13 @@ Partial Public Class Form1
         ShowUndo()
     End Sub
 
+    ' True when txtWidth and txtHeight hold sizes; else a MsgBox names the bad one.
+    Private Function CheckSize() As Boolean
+        Return CheckNumber(txtWidth, "Width", 1, 10000, True) AndAlso CheckNumber(txtHeight, "Height", 1, 10000, True)
+    End Function
+
     Private Sub cmdResize_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdResize.Click
-        If Not (CheckNumber(txtWidth, "Width", 1, 10000, True) AndAlso CheckNumber(txtHeight, "Height", 1, 10000, True)) Then Exit Sub
+        If Not CheckSize() Then Exit Sub
         TiffViewer1.Resize(CInt(txtWidth.Text), CInt(txtHeight.Text))
         ShowUndo()
     End Sub
@@ -381,6 +386,45 @@ Partial Public Class Form1
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         TiffViewer1.PasteFromClipboard()
         ShowUndo()
+    End Sub
+
+    Private Sub ReportPrint(ByVal printed As Boolean)
+        If Not printed Then MsgBox("The image was not printed.", MsgBoxStyle.Exclamation)
+    End Sub
+
+    ' True when txtPrinterName is filled; else a MsgBox asks for it.
+    Private Function CheckPrinterName() As Boolean
+        If txtPrinterName.Text <> "" Then Return True
+        MsgBox("Please enter the Printer Name.", MsgBoxStyle.Exclamation)
+        Return False
+    End Function
+
+    Private Sub cmdPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPrint.Click
+        ReportPrint(TiffViewer1.PrintImage())
+    End Sub
+
+    Private Sub cmdPrintBySize_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPrintBySize.Click
+        If Not CheckSize() Then Exit Sub
+        ReportPrint(TiffViewer1.PrintImageBySize(CInt(txtWidth.Text), CInt(txtHeight.Text)))
+    End Sub
+
+    Private Sub cmdDefaultPrinter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDefaultPrinter.Click
+        ReportPrint(TiffViewer1.PrintToDefaultPrinter())
+    End Sub
+
+    Private Sub cmdDefaultPrinterBySize_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDefaultPrinterBySize.Click
+        If Not CheckSize() Then Exit Sub
+        ReportPrint(TiffViewer1.PrintToDefaultPrinterBySize(CInt(txtWidth.Text), CInt(txtHeight.Text)))
+    End Sub
+
+    Private Sub cmdSelectPrinter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSelectPrinter.Click
+        If Not CheckPrinterName() Then Exit Sub
+        ReportPrint(TiffViewer1.PrintToPrintServer(txtServerName.Text, txtPrinterName.Text))
+    End Sub
+
+    Private Sub cmdSelectPrinterBySize_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSelectPrinterBySize.Click
+        If Not (CheckPrinterName() AndAlso CheckSize()) Then Exit Sub
+        ReportPrint(TiffViewer1.PrintToPrintServerBySize(txtServerName.Text, txtPrinterName.Text, CInt(txtWidth.Text), CInt(txtHeight.Text)))
     End Sub
 
 End Class

@@ -4,6 +4,7 @@
 ' BitMiracle.LibTiff.NET). It has only the members that Form1 calls, under the names and
 ' signatures of TIFFVIEWERLib._DTiffViewer, and the control's own properties that Form1 sets.
 Imports System.Drawing.Imaging
+Imports System.Drawing.Printing
 Imports BitMiracle.LibTiff.Classic
 
 Public Class AxTiffViewer
@@ -510,5 +511,74 @@ Public Class AxTiffViewer
         End Using
         Replace(edited)
     End Sub
+
+    ' Prints after a print dialog on the printer picked there; False when it is cancelled.
+    Public Function PrintImage() As Boolean
+        Return PrintWithDialog(Size.Empty)
+    End Function
+
+    ' Width and Height, here and below, are the printed size in hundredths of an inch.
+    Public Function PrintImageBySize(ByVal Width As Integer, ByVal Height As Integer) As Boolean
+        Return PrintWithDialog(New Size(Width, Height))
+    End Function
+
+    Public Function PrintToDefaultPrinter() As Boolean
+        Return Print(New PrinterSettings, Size.Empty)
+    End Function
+
+    Public Function PrintToDefaultPrinterBySize(ByVal Width As Integer, ByVal Height As Integer) As Boolean
+        Return Print(New PrinterSettings, New Size(Width, Height))
+    End Function
+
+    ' Prints to the queue PrinterName when PrintServerName is blank, else to \\PrintServerName\PrinterName.
+    Public Function PrintToPrintServer(ByVal PrintServerName As String, ByVal PrinterName As String) As Boolean
+        Return Print(Printer(PrintServerName, PrinterName), Size.Empty)
+    End Function
+
+    Public Function PrintToPrintServerBySize(ByVal PrintServerName As String, ByVal PrinterName As String, ByVal Width As Integer, ByVal Height As Integer) As Boolean
+        Return Print(Printer(PrintServerName, PrinterName), New Size(Width, Height))
+    End Function
+
+    ' The settings of that printer; Nothing when it is not installed (Mono fails on an unknown name).
+    Private Shared Function Printer(ByVal server As String, ByVal name As String) As PrinterSettings
+        Dim queue As String = If(server = "", name, "\\" & server & "\" & name)
+        If Not PrinterSettings.InstalledPrinters.Cast(Of String)().Contains(queue) Then Return Nothing
+        Dim settings As New PrinterSettings
+        settings.PrinterName = queue
+        Return settings
+    End Function
+
+    Private Function PrintWithDialog(ByVal printed As Size) As Boolean
+        If picture Is Nothing Then Return False
+        Using dialog As New PrintDialog
+            dialog.PrinterSettings = New PrinterSettings
+            If dialog.ShowDialog() <> DialogResult.OK Then Return False
+            Return Print(dialog.PrinterSettings, printed)
+        End Using
+    End Function
+
+    ' Prints the image at its top left margin, printed large, or when printed is empty as large as
+    ' the margins allow keeping its aspect; False when the printer is not there or printing fails.
+    Private Function Print(ByVal settings As PrinterSettings, ByVal printed As Size) As Boolean
+        If picture Is Nothing OrElse settings Is Nothing OrElse Not settings.IsValid Then Return False
+        Try
+            Using document As New PrintDocument
+                document.PrinterSettings = settings
+                document.PrintController = New StandardPrintController
+                AddHandler document.PrintPage, Sub(sender As Object, e As PrintPageEventArgs)
+                                                   Dim area As Rectangle = e.MarginBounds
+                                                   If printed.IsEmpty Then
+                                                       Dim scale As Double = Math.Min(area.Width / picture.Width, area.Height / picture.Height)
+                                                       printed = New Size(CInt(picture.Width * scale), CInt(picture.Height * scale))
+                                                   End If
+                                                   e.Graphics.DrawImage(picture, New Rectangle(area.Location, printed))
+                                               End Sub
+                document.Print()
+            End Using
+            Return True
+        Catch
+            Return False
+        End Try
+    End Function
 
 End Class
