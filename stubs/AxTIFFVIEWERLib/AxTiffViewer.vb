@@ -127,8 +127,13 @@ Public Class AxTiffViewer
 
     ' Shows the image in the file; an unreadable file leaves the control as it was.
     Public Sub LoadImage(ByVal FilePath As String)
-        If Not CheckValidFormat(FilePath) Then Return
-        Using source As Image = Image.FromFile(FilePath)
+        Dim source As Image
+        Try
+            source = Image.FromFile(FilePath)
+        Catch
+            Return
+        End Try
+        Using source
             picture = New Bitmap(source)
             picture.SetResolution(source.HorizontalResolution, source.VerticalResolution)
         End Using
@@ -197,10 +202,10 @@ Public Class AxTiffViewer
         If picture IsNot Nothing Then
             e.Graphics.InterpolationMode = Drawing2D.InterpolationMode.NearestNeighbor
             e.Graphics.PixelOffsetMode = Drawing2D.PixelOffsetMode.Half
-            e.Graphics.DrawImage(picture, ImageBounds())
+            Dim bounds As Rectangle = ImageBounds()
+            e.Graphics.DrawImage(picture, bounds)
             If Not selection.IsEmpty Then
                 Using pen As New Pen(ForeColor)
-                    Dim bounds As Rectangle = ImageBounds()
                     e.Graphics.DrawRectangle(pen, CSng(bounds.X + selection.X * ZoomRatio), CSng(bounds.Y + selection.Y * ZoomRatio), CSng(selection.Width * ZoomRatio), CSng(selection.Height * ZoomRatio))
                 End Using
             End If
