@@ -209,7 +209,7 @@ Partial Public Class Form1
 
     Private Sub cmdOriginal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOriginal.Click
         TiffViewer1.LoadImage(Text1.Text)
-        cmdUndo.Enabled = False
+        ShowUndo()
     End Sub
 
     Private Sub cmdZoomIn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdZoomIn.Click

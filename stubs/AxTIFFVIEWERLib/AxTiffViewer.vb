@@ -162,8 +162,10 @@ Public Class AxTiffViewer
         Return CInt(picture.VerticalResolution)
     End Function
 
-    ' Shows the image at ZoomRatio, with scroll bars when it is larger than the control.
+    ' Shows the image at ZoomRatio (kept from 1/1024 to 1024, where sizes and positions fit an
+    ' Integer), with scroll bars when it is larger than the control.
     Public Sub Zoom()
+        ZoomRatio = Math.Max(1 / 1024, Math.Min(ZoomRatio, 1024))
         AutoScrollMinSize = If(picture Is Nothing, Size.Empty, ImageBounds().Size)
         Invalidate()
     End Sub
@@ -294,7 +296,7 @@ Public Class AxTiffViewer
     End Sub
 
     Public Sub CopySelectionToClipboard()
-        If picture Is Nothing OrElse selection.IsEmpty Then Return
+        If picture Is Nothing OrElse selection.Width = 0 OrElse selection.Height = 0 Then Return
         Clipboard.SetData(ClipboardFormat, picture.Clone(selection, PixelFormat.Format32bppArgb))
     End Sub
 
@@ -488,14 +490,23 @@ Public Class AxTiffViewer
         Replace(FromPixels(pixels, picture.Width, picture.Height))
     End Sub
 
-    ' Resamples the image to NewWidth x NewHeight.
+    ' Resamples the image to NewWidth x NewHeight, from a copy that repeats the edge pixels one
+    ' pixel further out: libgdiplus blends the edges with transparency, even with a wrap mode.
     Public Shadows Sub Resize(ByVal NewWidth As Integer, ByVal NewHeight As Integer)
         If picture Is Nothing Then Return
+        Dim padded As New Bitmap(picture.Width + 2, picture.Height + 2)
+        Using g As Graphics = Graphics.FromImage(padded)
+            g.InterpolationMode = Drawing2D.InterpolationMode.NearestNeighbor
+            g.SetClip(New Rectangle(1, 1, picture.Width, picture.Height), Drawing2D.CombineMode.Exclude)
+            g.DrawImage(picture, 0, 0, padded.Width, padded.Height)
+            g.ResetClip()
+            g.DrawImage(picture, 1, 1, picture.Width, picture.Height)
+        End Using
         Dim edited As New Bitmap(NewWidth, NewHeight)
         Using g As Graphics = Graphics.FromImage(edited)
             g.InterpolationMode = Drawing2D.InterpolationMode.HighQualityBicubic
             g.PixelOffsetMode = Drawing2D.PixelOffsetMode.Half
-            g.DrawImage(picture, 0, 0, NewWidth, NewHeight)
+            g.DrawImage(padded, New Rectangle(0, 0, NewWidth, NewHeight), 1, 1, picture.Width, picture.Height, GraphicsUnit.Pixel)
         End Using
         Replace(edited)
     End Sub

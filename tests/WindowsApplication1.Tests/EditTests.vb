@@ -73,6 +73,11 @@ Public Class EditTests
             Using shown As Bitmap = Saved(form)
                 Assert.Equal(New Size(8, 3), shown.Size)
             End Using
+            form.cboFormat.SelectedIndex = 2
+            Assert.Null(ClickForMessage(form.cmdSave))
+            Using shown As New Bitmap(form.Text2.Text)
+                Assert.Equal({255, 255}, {shown.GetPixel(0, 0).A, shown.GetPixel(7, 1).A})
+            End Using
         End Using
     End Sub
 
@@ -145,6 +150,10 @@ Public Class EditTests
                 Assert.Equal(New Size(4, 2), shown.Size)
                 Assert.Equal(New Point(0, 0), RedPixel(shown))
             End Using
+            form.cmdRotate90.PerformClick()
+            System.IO.File.Delete(form.Text1.Text)
+            form.cmdOriginal.PerformClick()
+            Assert.True(form.cmdUndo.Enabled)
         End Using
     End Sub
 

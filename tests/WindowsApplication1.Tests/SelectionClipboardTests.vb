@@ -31,6 +31,12 @@ Public Class SelectionClipboardTests
                 Assert.Equal(Color.Red.ToArgb(), shown.GetPixel(0, 0).ToArgb())
                 Assert.Equal(Color.White.ToArgb(), shown.GetPixel(1, 0).ToArgb())
             End Using
+            MouseAt(viewer, "Down", 0, 1)
+            MouseAt(viewer, "Move", 3, 1)
+            MouseAt(viewer, "Up", 3, 1)
+            form.Button1.PerformClick()
+            form.Button3.PerformClick()
+            Assert.Equal(5, viewer.GetWidth())
         End Using
     End Sub
 

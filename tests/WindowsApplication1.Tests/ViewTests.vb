@@ -18,6 +18,15 @@ Public Class ViewTests
             form.cmdZoomByHeight.PerformClick()
             Assert.Equal((height - SystemInformation.HorizontalScrollBarHeight) / 50, viewer.ZoomRatio, 6)
             Assert.True(viewer.HorizontalScroll.Visible)
+            For i As Integer = 1 To 30
+                form.cmdZoomIn.PerformClick()
+            Next
+            Painted(viewer).Dispose()
+            For i As Integer = 1 To 60
+                form.cmdZoomOut.PerformClick()
+            Next
+            MouseAt(viewer, "Move", 300, 300)
+            Assert.True(CInt(form.txtMousePosX.Text) > 100)
         End Using
     End Sub
 
