@@ -222,6 +222,12 @@ Public Class AxTiffViewer
         MyBase.OnPaint(e)
     End Sub
 
+    ' Scrolling moves what was painted, the border too: paint it all again.
+    Protected Overrides Sub OnScroll(ByVal se As ScrollEventArgs)
+        Invalidate()
+        MyBase.OnScroll(se)
+    End Sub
+
     Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
         mouse = e.Location
         dragFrom = e.Location

@@ -92,6 +92,14 @@ Public Module FormDriver
         GetType(Control).GetMethod("OnMouse" & kind, System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance).Invoke(control, {New MouseEventArgs(button, 1, x, y, 0)})
     End Sub
 
+    ' Lets the window system show what the program painted.
+    Public Sub Settle()
+        For i As Integer = 1 To 20
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Next
+    End Sub
+
     ' What control shows now.
     Public Function Painted(ByVal control As Control) As Bitmap
         Dim bmp As New Bitmap(control.Width, control.Height)

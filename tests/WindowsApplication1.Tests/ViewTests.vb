@@ -84,6 +84,19 @@ Public Class ViewTests
                 Assert.Equal(Color.Lime.ToArgb(), shown.GetPixel(200, viewer.Height - 3).ToArgb())
                 Assert.Equal(form.BackColor.ToArgb(), shown.GetPixel(3, 200).ToArgb())
             End Using
+            For i As Integer = 1 To 6
+                form.cmdZoomIn.PerformClick()
+            Next
+            Settle()
+            Dim bar As Object = GetType(ScrollableControl).GetField("vscrollbar", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(viewer)
+            GetType(ScrollBar).GetMethod("LargeIncrement", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(bar, Nothing)
+            Settle()
+            Using screen As New Bitmap(1, 1)
+                Using g As Graphics = Graphics.FromImage(screen)
+                    g.CopyFromScreen(viewer.PointToScreen(New Point(200, 0)), Point.Empty, screen.Size)
+                End Using
+                Assert.Equal(Color.Lime.ToArgb(), screen.GetPixel(0, 0).ToArgb())
+            End Using
         End Using
     End Sub
 
