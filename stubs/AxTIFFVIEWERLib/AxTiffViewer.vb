@@ -222,10 +222,15 @@ Public Class AxTiffViewer
         MyBase.OnPaint(e)
     End Sub
 
-    ' Scrolling moves what was painted, the border too: paint it all again.
+    ' Scrolling, by scroll bar or wheel, moves what was painted, the border too: paint it all again.
     Protected Overrides Sub OnScroll(ByVal se As ScrollEventArgs)
         Invalidate()
         MyBase.OnScroll(se)
+    End Sub
+
+    Protected Overrides Sub OnMouseWheel(ByVal e As MouseEventArgs)
+        MyBase.OnMouseWheel(e)
+        Invalidate()
     End Sub
 
     Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)

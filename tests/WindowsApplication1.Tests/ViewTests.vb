@@ -90,15 +90,22 @@ Public Class ViewTests
             Settle()
             Dim bar As Object = GetType(ScrollableControl).GetField("vscrollbar", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(viewer)
             GetType(ScrollBar).GetMethod("LargeIncrement", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(bar, Nothing)
-            Settle()
-            Using screen As New Bitmap(1, 1)
-                Using g As Graphics = Graphics.FromImage(screen)
-                    g.CopyFromScreen(viewer.PointToScreen(New Point(200, 0)), Point.Empty, screen.Size)
-                End Using
-                Assert.Equal(Color.Lime.ToArgb(), screen.GetPixel(0, 0).ToArgb())
-            End Using
+            Assert.Equal({0, 1, 2}, LimeRowsOnScreen(viewer))
+            GetType(Control).GetMethod("OnMouseWheel", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(viewer, {New MouseEventArgs(MouseButtons.None, 0, 100, 100, 120)})
+            Assert.Equal({0, 1, 2}, LimeRowsOnScreen(viewer))
         End Using
     End Sub
+
+    ' The rows of the viewer, above its horizontal scroll bar, that show lime at x = 200 on the screen.
+    Private Shared Function LimeRowsOnScreen(ByVal viewer As Control) As Integer()
+        Settle()
+        Using screen As New Bitmap(1, viewer.Height - SystemInformation.HorizontalScrollBarHeight)
+            Using g As Graphics = Graphics.FromImage(screen)
+                g.CopyFromScreen(viewer.PointToScreen(New Point(200, 0)), Point.Empty, screen.Size)
+            End Using
+            Return Enumerable.Range(0, screen.Height).Where(Function(y) screen.GetPixel(0, y).ToArgb() = Color.Lime.ToArgb()).ToArray()
+        End Using
+    End Function
 
     <Fact>
     Public Sub ABadBorderWidthIsNamedAndNotUsed()
