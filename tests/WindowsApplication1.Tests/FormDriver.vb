@@ -87,9 +87,9 @@ Public Module FormDriver
                                                End Sub)
     End Function
 
-    ' Sends a mouse event ("Down", "Move" or "Up") at (x, y) of control, as the window system does.
-    Public Sub MouseAt(ByVal control As Control, ByVal kind As String, ByVal x As Integer, ByVal y As Integer, Optional ByVal button As MouseButtons = MouseButtons.Left)
-        GetType(Control).GetMethod("OnMouse" & kind, System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance).Invoke(control, {New MouseEventArgs(button, 1, x, y, 0)})
+    ' Sends a mouse event ("Down", "Move", "Up" or "Wheel", turned by delta) at (x, y) of control, as the window system does.
+    Public Sub MouseAt(ByVal control As Control, ByVal kind As String, ByVal x As Integer, ByVal y As Integer, Optional ByVal button As MouseButtons = MouseButtons.Left, Optional ByVal delta As Integer = 0)
+        GetType(Control).GetMethod("OnMouse" & kind, System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance).Invoke(control, {New MouseEventArgs(button, 1, x, y, delta)})
     End Sub
 
     ' Lets the window system show what the program painted.

@@ -91,7 +91,7 @@ Public Class ViewTests
             Dim bar As Object = GetType(ScrollableControl).GetField("vscrollbar", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(viewer)
             GetType(ScrollBar).GetMethod("LargeIncrement", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(bar, Nothing)
             Assert.Equal({0, 1, 2}, LimeRowsOnScreen(viewer))
-            GetType(Control).GetMethod("OnMouseWheel", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(viewer, {New MouseEventArgs(MouseButtons.None, 0, 100, 100, 120)})
+            MouseAt(viewer, "Wheel", 100, 100, MouseButtons.None, 120)
             Assert.Equal({0, 1, 2}, LimeRowsOnScreen(viewer))
         End Using
     End Sub
