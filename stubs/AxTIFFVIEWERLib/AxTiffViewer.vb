@@ -354,7 +354,7 @@ Public Class AxTiffViewer
     ' the others as 24-bit RGB.
     Public Function SaveAsTiff(ByVal FilePath As String) As Boolean
         If picture Is Nothing Then Return False
-        Dim bilevel As Boolean = TiffCompression >= 2 AndAlso TiffCompression <= 4
+        Dim bilevel As Boolean = TiffCompression >= Compression.CCITTRLE AndAlso TiffCompression <= Compression.CCITTFAX4
         Dim pixels() As Integer = ReadPixels(picture)
         Dim width As Integer = picture.Width
         Using tif As Tiff = Tiff.Open(FilePath, "w")
